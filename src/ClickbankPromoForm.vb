@@ -1,0 +1,3 @@
+Public Class ClickbankPromoForm
+
+End Class

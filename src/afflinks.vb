@@ -1,0 +1,3 @@
+Public Class afflinks
+
+End Class

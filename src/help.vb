@@ -1,0 +1,3 @@
+Public Class help
+
+End Class
