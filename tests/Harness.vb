@@ -1,0 +1,116 @@
+Imports System.IO
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Each test runs Form1 as the program does, with the current folder set to a temporary one that
+''' holds a fresh clickbank.mdb made from the shipped clickbank.sql.
+''' </summary>
+Public MustInherit Class Harness
+    Implements IDisposable
+
+    Private ReadOnly startFolder As String = Environment.CurrentDirectory
+    Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Protected ReadOnly Property DatabaseFile As String
+        Get
+            Return Path.Combine(Folder, "clickbank.mdb")
+        End Get
+    End Property
+    Private openedForm As Form1
+
+    Protected Sub New()
+        Directory.CreateDirectory(Folder)
+        Execute(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "clickbank.sql")))
+        Environment.CurrentDirectory = Folder
+    End Sub
+
+    ''' <summary>Form1, shown on first use so that its Load runs.</summary>
+    Protected ReadOnly Property Window As Form1
+        Get
+            If openedForm Is Nothing Then
+                openedForm = New Form1()
+                openedForm.Show()
+            End If
+            Return openedForm
+        End Get
+    End Property
+
+    Protected Sub Execute(ByVal sql As String)
+        Using database As New SqliteConnection("Data Source=" & DatabaseFile), command As New SqliteCommand(sql, database)
+            database.Open()
+            command.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>The first column of every row that the query returns, as text.</summary>
+    Protected Function Rows(ByVal sql As String) As List(Of String)
+        Dim values As New List(Of String)
+        Using database As New SqliteConnection("Data Source=" & DatabaseFile), command As New SqliteCommand(sql, database)
+            database.Open()
+            Using reader = command.ExecuteReader()
+                While reader.Read()
+                    values.Add(Convert.ToString(reader(0)))
+                End While
+            End Using
+        End Using
+        Return values
+    End Function
+
+    Protected Function Listed() As List(Of String)
+        Return Window.opportunities.Items.Cast(Of Object)().Select(Function(item) CStr(item)).ToList()
+    End Function
+
+    Protected Sub Browse(ByVal category As String, ByVal subCategory As String)
+        Window.category.SelectedIndex = Window.category.Items.IndexOf(category)
+        Window.subcategory.SelectedIndex = Window.subcategory.Items.IndexOf(subCategory)
+    End Sub
+
+    Protected Sub Check(ByVal ParamArray titles() As String)
+        For Each title In titles
+            Window.opportunities.SetItemChecked(Window.opportunities.Items.IndexOf(title), True)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Runs an action of the window and answers each modal dialog that it opens, in order: a dialog
+    ''' with a text box gets the answer typed and OK pressed, any other the button of that text.
+    ''' Returns what each dialog showed: "caption|message" for a message box, else "caption|" and the
+    ''' text of its controls.
+    ''' </summary>
+    Protected Function Answer(ByVal action As Action, ByVal ParamArray answers() As String) As List(Of String)
+        Dim pending As New Queue(Of String)(answers)
+        Dim shown As New List(Of String)
+        Dim answered As New List(Of Form)
+        Dim timer As New Timer() With {.Interval = 20}
+        AddHandler timer.Tick,
+            Sub()
+                Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not answered.Contains(f))
+                If dialog Is Nothing Then Return
+                answered.Add(dialog)
+                Dim controls = dialog.Controls.Cast(Of Control)()
+                Dim message = dialog.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                shown.Add(dialog.Text & "|" & If(message IsNot Nothing, CStr(message.GetValue(dialog)), String.Join("|", controls.Select(Function(c) c.Text))))
+                Dim reply = If(pending.Count > 0, pending.Dequeue(), "")
+                Dim input = controls.OfType(Of TextBox)().FirstOrDefault()
+                If input IsNot Nothing Then input.Text = reply : reply = "OK"
+                Dim button = controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = reply)
+                If button IsNot Nothing Then button.PerformClick() Else dialog.DialogResult = DialogResult.Cancel
+            End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+        Assert.Empty(pending)
+        Return shown
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If openedForm IsNot Nothing Then openedForm.Dispose()
+        Environment.CurrentDirectory = startFolder
+        Directory.Delete(Folder, True)
+    End Sub
+End Class
