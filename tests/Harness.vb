@@ -30,6 +30,7 @@ Public MustInherit Class Harness
     Protected ReadOnly Property Window As Form1
         Get
             If openedForm Is Nothing Then
+                dialogWatch = New Timer() With {.Interval = 20, .Enabled = True}
                 openedForm = New Form1()
                 openedForm.Show()
             End If
@@ -73,44 +74,44 @@ Public MustInherit Class Harness
         Next
     End Sub
 
+    Private replies As New Queue(Of String)
+    Private ReadOnly shown As New List(Of String)
+    Private ReadOnly answered As New List(Of Form)
+    Private WithEvents dialogWatch As Timer
+
     ''' <summary>
     ''' Runs an action of the window and answers each modal dialog that it opens, in order: a dialog
     ''' with a text box gets the answer typed and OK pressed, any other the button of that text.
     ''' Returns what each dialog showed: "caption|message" for a message box, else "caption|" and the
-    ''' text of its controls.
+    ''' text of its controls. A dialog that no answer is left for is cancelled, and fails the test.
     ''' </summary>
     Protected Function Answer(ByVal action As Action, ByVal ParamArray answers() As String) As List(Of String)
-        Dim pending As New Queue(Of String)(answers)
-        Dim shown As New List(Of String)
-        Dim answered As New List(Of Form)
-        Dim timer As New Timer() With {.Interval = 20}
-        AddHandler timer.Tick,
-            Sub()
-                Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not answered.Contains(f))
-                If dialog Is Nothing Then Return
-                answered.Add(dialog)
-                Dim controls = dialog.Controls.Cast(Of Control)()
-                Dim message = dialog.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-                shown.Add(dialog.Text & "|" & If(message IsNot Nothing, CStr(message.GetValue(dialog)), String.Join("|", controls.Select(Function(c) c.Text))))
-                Dim reply = If(pending.Count > 0, pending.Dequeue(), "")
-                Dim input = controls.OfType(Of TextBox)().FirstOrDefault()
-                If input IsNot Nothing Then input.Text = reply : reply = "OK"
-                Dim button = controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = reply)
-                If button IsNot Nothing Then button.PerformClick() Else dialog.DialogResult = DialogResult.Cancel
-            End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Dispose()
-        End Try
-        Assert.Empty(pending)
-        Return shown
+        replies = New Queue(Of String)(answers)
+        action()
+        Assert.Empty(replies)
+        Dim dialogs As New List(Of String)(shown)
+        shown.Clear()
+        Return dialogs
     End Function
 
+    Private Sub AnswerDialog() Handles dialogWatch.Tick
+        Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not answered.Contains(f))
+        If dialog Is Nothing Then Return
+        answered.Add(dialog)
+        Dim controls = dialog.Controls.Cast(Of Control)()
+        Dim message = dialog.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+        shown.Add(dialog.Text & "|" & If(message IsNot Nothing, CStr(message.GetValue(dialog)), String.Join("|", controls.Select(Function(c) c.Text))))
+        Dim reply = If(replies.Count > 0, replies.Dequeue(), "")
+        Dim input = controls.OfType(Of TextBox)().FirstOrDefault()
+        If input IsNot Nothing Then input.Text = reply : reply = "OK"
+        Dim button = controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = reply)
+        If button IsNot Nothing Then button.PerformClick() Else dialog.DialogResult = DialogResult.Cancel
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
-        If openedForm IsNot Nothing Then openedForm.Dispose()
+        If openedForm IsNot Nothing Then openedForm.Dispose() : dialogWatch.Dispose()
         Environment.CurrentDirectory = startFolder
         Directory.Delete(Folder, True)
+        Assert.Empty(shown)
     End Sub
 End Class
