@@ -96,7 +96,7 @@ Namespace Global.System.Data.OleDb
 
         ' The Jet forms that SQLite lacks: LCASE is LOWER, and Jet's DELETE may name columns or *
         ' before FROM and put the table in brackets.
-        Friend Shared Function ToSqlite(ByVal jet As String) As String
+        Private Shared Function ToSqlite(ByVal jet As String) As String
             Dim sql As String = Regex.Replace(jet, "\bLCASE\s*\(", "LOWER(", RegexOptions.IgnoreCase)
             Return Regex.Replace(sql, "^\s*DELETE\b.*?\bFROM\b\s*\(?\s*(\w+)\s*\)?", "DELETE FROM $1 ", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
         End Function
@@ -143,29 +143,28 @@ Namespace Global.System.Data.OleDb
         Public Sub New()
         End Sub
 
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal srcColumn As String)
-            ParameterName = name
-            OleDbType = dataType
+        ' SQLite takes the type of each value as it is, so the OleDb type is not kept.
+        Public Sub New(ByVal parameterName As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal sourceColumn As String)
+            Me.ParameterName = parameterName
             Me.Size = size
-            SourceColumn = srcColumn
+            Me.SourceColumn = sourceColumn
         End Sub
 
-        Public Sub New(ByVal parameterName As String, ByVal dbType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal isNullable As Boolean, ByVal precision As Byte, ByVal scale As Byte, ByVal srcColumn As String, ByVal srcVersion As DataRowVersion, ByVal value As Object)
-            Me.New(parameterName, dbType, size, srcColumn)
+        Public Sub New(ByVal parameterName As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal isNullable As Boolean, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, ByVal value As Object)
+            Me.New(parameterName, dataType, size, sourceColumn)
             Me.Direction = direction
             Me.IsNullable = isNullable
             Me.Precision = precision
             Me.Scale = scale
-            SourceVersion = srcVersion
+            Me.SourceVersion = sourceVersion
             Me.Value = value
         End Sub
 
-        Public Sub New(ByVal parameterName As String, ByVal dbType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, ByVal sourceColumnNullMapping As Boolean, ByVal value As Object)
-            Me.New(parameterName, dbType, size, direction, False, precision, scale, sourceColumn, sourceVersion, value)
+        Public Sub New(ByVal parameterName As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, ByVal sourceColumnNullMapping As Boolean, ByVal value As Object)
+            Me.New(parameterName, dataType, size, direction, False, precision, scale, sourceColumn, sourceVersion, value)
             Me.SourceColumnNullMapping = sourceColumnNullMapping
         End Sub
 
-        Public Property OleDbType As OleDbType = OleDbType.VarWChar
         Public Overrides Property DbType As DbType = DbType.String
         Public Overrides Property Direction As ParameterDirection = ParameterDirection.Input
         Public Overrides Property IsNullable As Boolean
@@ -192,11 +191,6 @@ Namespace Global.System.Data.OleDb
             Dim parameter As New OleDbParameter() With {.ParameterName = parameterName, .Value = value}
             _items.Add(parameter)
             Return parameter
-        End Function
-
-        Public Overloads Function Add(ByVal value As OleDbParameter) As OleDbParameter
-            _items.Add(value)
-            Return value
         End Function
 
         Public Overrides Function Add(ByVal value As Object) As Integer
@@ -292,33 +286,6 @@ Namespace Global.System.Data.OleDb
             End Get
             Set(ByVal value As OleDbCommand)
                 MyBase.SelectCommand = value
-            End Set
-        End Property
-
-        Public Shadows Property InsertCommand As OleDbCommand
-            Get
-                Return CType(MyBase.InsertCommand, OleDbCommand)
-            End Get
-            Set(ByVal value As OleDbCommand)
-                MyBase.InsertCommand = value
-            End Set
-        End Property
-
-        Public Shadows Property UpdateCommand As OleDbCommand
-            Get
-                Return CType(MyBase.UpdateCommand, OleDbCommand)
-            End Get
-            Set(ByVal value As OleDbCommand)
-                MyBase.UpdateCommand = value
-            End Set
-        End Property
-
-        Public Shadows Property DeleteCommand As OleDbCommand
-            Get
-                Return CType(MyBase.DeleteCommand, OleDbCommand)
-            End Get
-            Set(ByVal value As OleDbCommand)
-                MyBase.DeleteCommand = value
             End Set
         End Property
     End Class
