@@ -98,7 +98,7 @@ Namespace Global.System.Data.OleDb
         ' before FROM and put the table in brackets.
         Private Shared Function ToSqlite(ByVal jet As String) As String
             Dim sql As String = Regex.Replace(jet, "\bLCASE\s*\(", "LOWER(", RegexOptions.IgnoreCase)
-            Return Regex.Replace(sql, "^\s*DELETE\b.*?\bFROM\b\s*\(?\s*(\w+)\s*\)?", "DELETE FROM $1 ", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+            Return Regex.Replace(sql, "^\s*DELETE\b.*?\bFROM\b\s*\(?\s*([\w\[\]`]+)\s*\)?", "DELETE FROM $1 ", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
         End Function
 
         ' The parameters go over without their names, so SQLite binds them to the ? marks by position.
