@@ -21,8 +21,7 @@ Namespace Global.System.Data.OleDb
         Public Overrides Property ConnectionString As String
 
         Public Overrides Sub Open()
-            Dim settings As New DbConnectionStringBuilder() With {.ConnectionString = ConnectionString}
-            Dim database As New SqliteConnection("Data Source=" & Path.GetFullPath(CStr(settings("Data Source"))) & ";FailIfMissing=True")
+            Dim database As New SqliteConnection("Data Source=" & Path.GetFullPath(DataSource) & ";FailIfMissing=True")
             database.Open()
             Engine = database
         End Sub
