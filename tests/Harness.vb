@@ -38,8 +38,12 @@ Public MustInherit Class Harness
         End Get
     End Property
 
-    Protected Sub Execute(ByVal sql As String)
+    ''' <summary>Runs SQL on the test's database, with the values bound to its ? marks in order.</summary>
+    Protected Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
         Using database As New SqliteConnection("Data Source=" & DatabaseFile), command As New SqliteCommand(sql, database)
+            For Each value In values
+                command.Parameters.Add(New SqliteParameter() With {.Value = value})
+            Next
             database.Open()
             command.ExecuteNonQuery()
         End Using

@@ -33,7 +33,7 @@ Public Class JobTests
         Dim visit = Path.Combine(Folder, "visit.sh")
         File.WriteAllText(visit, "#!/bin/sh" & vbLf & "echo ""$0"" > """ & visit & ".log""" & vbLf)
         Process.Start("chmod", "+x " & visit).WaitForExit()
-        Execute("UPDATE products SET hoplink = '" & visit & "' WHERE title = 'Search Traffic Secrets'")
+        Execute("UPDATE products SET hoplink = ? WHERE title = ?", visit, "Search Traffic Secrets")
         Browse("Business", "Marketing")
         Window.opportunities.SelectedIndex = 1
         Window.link.PerformClick()
@@ -62,7 +62,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub ShowFavoritesListsTheFavoriteProducts()
-        Execute("INSERT INTO favorites (fav_code) VALUES (5); INSERT INTO favorites (fav_code) VALUES (1)")
+        Execute("INSERT INTO favorites (fav_code) VALUES (?), (?)", 5, 1)
         Window.seefav.PerformClick()
         Assert.Equal({"Email Marketing Basics", "Ten Minute Workouts"}, Listed().OrderBy(Function(t) t))
         Window.opportunities.SelectedIndex = Listed().IndexOf("Ten Minute Workouts")
@@ -71,7 +71,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub RemoveFromFavoritesDropsTheSelectedProduct()
-        Execute("INSERT INTO favorites (fav_code) VALUES (2); INSERT INTO favorites (fav_code) VALUES (6)")
+        Execute("INSERT INTO favorites (fav_code) VALUES (?), (?)", 2, 6)
         Window.DeleteFromFavoritesToolStripMenuItem.PerformClick()
         Window.opportunities.SelectedIndex = Listed().IndexOf("Healthy Eating Plan")
         Answer(AddressOf Window.VisitThisOpportuniToolStripMenuItem.PerformClick, "Yes", "OK")
@@ -81,7 +81,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub ClearFavoritesEmptiesTheTable()
-        Execute("INSERT INTO favorites (fav_code) VALUES (2); INSERT INTO favorites (fav_code) VALUES (6)")
+        Execute("INSERT INTO favorites (fav_code) VALUES (?), (?)", 2, 6)
         Window.seefav.PerformClick()
         Answer(AddressOf Window.TyToolStripMenuItem.PerformClick, "Yes")
         Assert.Empty(Rows("SELECT fav_code FROM favorites"))
@@ -100,7 +100,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub ShowAffiliateLinksListsEveryLink()
-        Execute("INSERT INTO hoplinks VALUES ('joe', 'mailguide.hop.clickbank.net'); INSERT INTO hoplinks VALUES ('ann', 'eatplan.hop.clickbank.net')")
+        Execute("INSERT INTO hoplinks VALUES (?, ?), (?, ?)", "joe", "mailguide.hop.clickbank.net", "ann", "eatplan.hop.clickbank.net")
         Dim shown = Answer(AddressOf Window.afflinks.PerformClick, "Close")
         Assert.Equal("My affiliate links|http://joe.mailguide.hop.clickbank.net" & vbLf & vbLf & "http://ann.eatplan.hop.clickbank.net" & vbLf & vbLf & "|Close",
                      shown.Single().Replace(vbCr, vbLf))
