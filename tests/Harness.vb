@@ -87,7 +87,8 @@ Public MustInherit Class Harness
     ''' Runs an action of the window and answers each modal dialog that it opens, in order: a dialog
     ''' with a text box gets the answer typed and OK pressed, any other the button of that text.
     ''' Returns what each dialog showed: "caption|message" for a message box, else "caption|" and the
-    ''' text of its controls. A dialog that no answer is left for is cancelled, and fails the test.
+    ''' text of its controls, a RichTextBox's lines joined by "/". A dialog that no answer is left
+    ''' for is cancelled, and fails the test.
     ''' </summary>
     Protected Function Answer(ByVal action As Action, ByVal ParamArray answers() As String) As List(Of String)
         replies = New Queue(Of String)(answers)
@@ -104,7 +105,7 @@ Public MustInherit Class Harness
         answered.Add(dialog)
         Dim controls = dialog.Controls.Cast(Of Control)()
         Dim message = dialog.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-        shown.Add(dialog.Text & "|" & If(message IsNot Nothing, CStr(message.GetValue(dialog)), String.Join("|", controls.Select(Function(c) c.Text))))
+        shown.Add(dialog.Text & "|" & If(message IsNot Nothing, CStr(message.GetValue(dialog)), String.Join("|", controls.Select(Function(c) If(TypeOf c Is RichTextBox, String.Join("/", DirectCast(c, RichTextBox).Lines), c.Text)))))
         Dim reply = If(replies.Count > 0, replies.Dequeue(), "")
         Dim input = controls.OfType(Of TextBox)().FirstOrDefault()
         If input IsNot Nothing Then input.Text = reply : reply = "OK"
