@@ -102,7 +102,7 @@ Public Class JobTests
     Public Sub ShowAffiliateLinksListsEveryLink()
         Execute("INSERT INTO hoplinks VALUES (?, ?), (?, ?)", "joe", "mailguide.hop.clickbank.net", "ann", "eatplan.hop.clickbank.net")
         Dim shown = Answer(AddressOf Window.afflinks.PerformClick, "Close")
-        Assert.Equal("My affiliate links|http://joe.mailguide.hop.clickbank.net/" & "/http://ann.eatplan.hop.clickbank.net/" & "/|Close", shown.Single())
+        Assert.Equal("My affiliate links|http://joe.mailguide.hop.clickbank.net//http://ann.eatplan.hop.clickbank.net//|Close", shown.Single())
     End Sub
 
     <Fact>
