@@ -108,6 +108,8 @@ Public Class Form1
 
         Dim pid As Integer
 
+        ' Clearing the combo for a new category leaves no selection, and nothing to list.
+        If subcategory.SelectedIndex < 0 Then Exit Sub
         Cursor.Current = Cursors.WaitCursor
         ' The index into opp matches the subcategory's position in the combo box, because
         ' sub_category fills both in the same loop.
@@ -337,7 +339,7 @@ Public Class Form1
                 OleDbCommand1.CommandText = "DELETE(favorites.fav_code)" & _
                                             "FROM(favorites)WHERE (((favorites.fav_code)=?))"
                 OleDbCommand1.Parameters.Clear()
-                OleDbCommand1.Parameters.AddWithValue("fav_code", fid)
+                OleDbCommand1.Parameters.AddWithValue("fav_code", prod(pk))
                 OleDbCommand1.ExecuteNonQuery()
                 counter += 1
             Catch ex As Exception
@@ -447,10 +449,13 @@ Public Class Form1
             OleDbCommand1.Parameters.Clear()
             OleDbCommand1.ExecuteNonQuery()
         Catch ex As Exception
-
+            MessageBox.Show("An error occured while removing your favorites." & vbCr & ex.Message, _
+                            "Error 107", _
+                            MessageBoxButtons.OK, _
+                            MessageBoxIcon.Error)
         End Try
         If OleDbConnection1.State = ConnectionState.Open Then OleDbConnection1.Close()
-        ' The list is reloaded so the screen matches the now empty favorites table.
+        ' The list is reloaded so the screen matches the favorites table.
         see_favorites()
     End Sub
 
@@ -491,6 +496,8 @@ Public Class Form1
                     If OleDbConnection1.State = ConnectionState.Closed Then OleDbConnection1.Open()
                     For Each pk In Me.opportunities.CheckedIndices
                         Try
+                            ' A failed insert closes the connection, so it is opened again for the next one.
+                            If OleDbConnection1.State = ConnectionState.Closed Then OleDbConnection1.Open()
                             fkey = Mid(hop(pk), hop(pk).IndexOf(".") + 2, hop(pk).Length)
                             OleDbCommand1.CommandText = "INSERT INTO hoplinks (nickname,url) VALUES(?,?)"
                             OleDbCommand1.Parameters.Clear()

@@ -96,6 +96,11 @@ Public Class JobTests
         Assert.Equal("Affiliate Links|2 affiliate link(s) created successfully.", shown.Last())
         Assert.Equal({"joe mailguide.hop.clickbank.net", "joe seotraffic.hop.clickbank.net"},
                      Rows("SELECT nickname || ' ' || url FROM hoplinks ORDER BY url"))
+        ' A link that fails to go in leaves the links after it to be made.
+        Execute("CREATE TRIGGER refuse BEFORE INSERT ON hoplinks WHEN NEW.url LIKE 'mailguide%' BEGIN SELECT RAISE(ABORT, 'refused'); END")
+        shown = Answer(AddressOf Window.customize.PerformClick, "Yes", "ann", "OK")
+        Assert.Equal("Affiliate Links|1 affiliate link(s) created successfully.", shown.Last())
+        Assert.Equal({"ann seotraffic.hop.clickbank.net"}, Rows("SELECT nickname || ' ' || url FROM hoplinks WHERE nickname = 'ann'"))
     End Sub
 
     <Fact>
