@@ -35,13 +35,13 @@ Partial Class Form1
         Me.Panel3 = New System.Windows.Forms.Panel()
         Me.opportunities = New System.Windows.Forms.CheckedListBox()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DeSelectAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SelectAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
         Me.AddToFavoritesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DeleteFromFavoritesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.VisitThisOpportuniToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ShowMyFavoritesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RemoveFromFavoritesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ClearMyFavoritesListToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator()
         Me.CreateAffiliateLinkToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.seehops = New System.Windows.Forms.ToolStripMenuItem()
@@ -204,21 +204,21 @@ Partial Class Form1
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem3, Me.ToolStripMenuItem2, Me.ToolStripSeparator5, Me.AddToFavoritesToolStripMenuItem, Me.DeleteFromFavoritesToolStripMenuItem, Me.VisitThisOpportuniToolStripMenuItem, Me.TyToolStripMenuItem, Me.ToolStripSeparator6, Me.CreateAffiliateLinkToolStripMenuItem, Me.seehops})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DeSelectAllToolStripMenuItem, Me.SelectAllToolStripMenuItem, Me.ToolStripSeparator5, Me.AddToFavoritesToolStripMenuItem, Me.ShowMyFavoritesToolStripMenuItem, Me.RemoveFromFavoritesToolStripMenuItem, Me.ClearMyFavoritesListToolStripMenuItem, Me.ToolStripSeparator6, Me.CreateAffiliateLinkToolStripMenuItem, Me.seehops})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(187, 192)
         '
-        'ToolStripMenuItem3
+        'DeSelectAllToolStripMenuItem
         '
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(186, 22)
-        Me.ToolStripMenuItem3.Text = "DeSelect All"
+        Me.DeSelectAllToolStripMenuItem.Name = "DeSelectAllToolStripMenuItem"
+        Me.DeSelectAllToolStripMenuItem.Size = New System.Drawing.Size(186, 22)
+        Me.DeSelectAllToolStripMenuItem.Text = "DeSelect All"
         '
-        'ToolStripMenuItem2
+        'SelectAllToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(186, 22)
-        Me.ToolStripMenuItem2.Text = "Select All"
+        Me.SelectAllToolStripMenuItem.Name = "SelectAllToolStripMenuItem"
+        Me.SelectAllToolStripMenuItem.Size = New System.Drawing.Size(186, 22)
+        Me.SelectAllToolStripMenuItem.Text = "Select All"
         '
         'ToolStripSeparator5
         '
@@ -231,23 +231,23 @@ Partial Class Form1
         Me.AddToFavoritesToolStripMenuItem.Size = New System.Drawing.Size(186, 22)
         Me.AddToFavoritesToolStripMenuItem.Text = "Add to Favorites"
         '
-        'DeleteFromFavoritesToolStripMenuItem
+        'ShowMyFavoritesToolStripMenuItem
         '
-        Me.DeleteFromFavoritesToolStripMenuItem.Name = "DeleteFromFavoritesToolStripMenuItem"
-        Me.DeleteFromFavoritesToolStripMenuItem.Size = New System.Drawing.Size(186, 22)
-        Me.DeleteFromFavoritesToolStripMenuItem.Text = "Show my Favorites"
+        Me.ShowMyFavoritesToolStripMenuItem.Name = "ShowMyFavoritesToolStripMenuItem"
+        Me.ShowMyFavoritesToolStripMenuItem.Size = New System.Drawing.Size(186, 22)
+        Me.ShowMyFavoritesToolStripMenuItem.Text = "Show my Favorites"
         '
-        'VisitThisOpportuniToolStripMenuItem
+        'RemoveFromFavoritesToolStripMenuItem
         '
-        Me.VisitThisOpportuniToolStripMenuItem.Name = "VisitThisOpportuniToolStripMenuItem"
-        Me.VisitThisOpportuniToolStripMenuItem.Size = New System.Drawing.Size(186, 22)
-        Me.VisitThisOpportuniToolStripMenuItem.Text = "Remove from Favorites"
+        Me.RemoveFromFavoritesToolStripMenuItem.Name = "RemoveFromFavoritesToolStripMenuItem"
+        Me.RemoveFromFavoritesToolStripMenuItem.Size = New System.Drawing.Size(186, 22)
+        Me.RemoveFromFavoritesToolStripMenuItem.Text = "Remove from Favorites"
         '
-        'TyToolStripMenuItem
+        'ClearMyFavoritesListToolStripMenuItem
         '
-        Me.TyToolStripMenuItem.Name = "TyToolStripMenuItem"
-        Me.TyToolStripMenuItem.Size = New System.Drawing.Size(186, 22)
-        Me.TyToolStripMenuItem.Text = "Clear my Favorites list"
+        Me.ClearMyFavoritesListToolStripMenuItem.Name = "ClearMyFavoritesListToolStripMenuItem"
+        Me.ClearMyFavoritesListToolStripMenuItem.Size = New System.Drawing.Size(186, 22)
+        Me.ClearMyFavoritesListToolStripMenuItem.Text = "Clear my Favorites list"
         '
         'ToolStripSeparator6
         '
@@ -672,9 +672,9 @@ Partial Class Form1
     Friend WithEvents Favo1 As opportunity.ProductsDataSet
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents AddToFavoritesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DeleteFromFavoritesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VisitThisOpportuniToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowMyFavoritesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemoveFromFavoritesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClearMyFavoritesListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents afflinks As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents OleDbSelectCommand5 As System.Data.OleDb.OleDbCommand
@@ -684,8 +684,8 @@ Partial Class Form1
     Friend WithEvents OleDbDataAdapter5 As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents Affiliates1 As opportunity.affiliates
     Friend WithEvents CreateAffiliateLinkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeSelectAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents seehops As System.Windows.Forms.ToolStripMenuItem

@@ -373,18 +373,15 @@ Public Class Form1
 
     End Sub
 
-    ''' <summary>
-    ''' This menu item is labelled "Show my Favorites" and only reloads the favorites list.
-    ''' </summary>
-    Private Sub DeleteFromFavoritesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteFromFavoritesToolStripMenuItem.Click
+    Private Sub ShowMyFavoritesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowMyFavoritesToolStripMenuItem.Click
         see_favorites()
     End Sub
 
     ''' <summary>
-    ''' This menu item is labelled "Remove from Favorites". The item is checked before the question
-    ''' is asked, and it stays checked if the user answers No.
+    ''' The selected item is checked before the question is asked, and it stays checked if the user
+    ''' answers No.
     ''' </summary>
-    Private Sub VisitThisOpportuniToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisitThisOpportuniToolStripMenuItem.Click
+    Private Sub RemoveFromFavoritesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveFromFavoritesToolStripMenuItem.Click
 
         Dim k As Integer
 
@@ -429,7 +426,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub TyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TyToolStripMenuItem.Click
+    Private Sub ClearMyFavoritesListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearMyFavoritesListToolStripMenuItem.Click
         If MessageBox.Show("Are you sure you want to remove all opportunities from your favorites list?", _
                                        "Remove Confirmation", _
                                         MessageBoxButtons.YesNo, _
@@ -577,7 +574,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub DeSelectAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeSelectAllToolStripMenuItem.Click
 
         If opportunities.Items.Count > 0 Then
 
@@ -590,7 +587,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub SelectAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectAllToolStripMenuItem.Click
         If opportunities.Items.Count > 0 Then
 
             Dim k As Integer = opportunities.Items.Count

@@ -72,9 +72,9 @@ Public Class JobTests
     <Fact>
     Public Sub RemoveFromFavoritesDropsTheSelectedProduct()
         Execute("INSERT INTO favorites (fav_code) VALUES (?), (?)", 2, 6)
-        Window.DeleteFromFavoritesToolStripMenuItem.PerformClick()
+        Window.ShowMyFavoritesToolStripMenuItem.PerformClick()
         Window.opportunities.SelectedIndex = Listed().IndexOf("Healthy Eating Plan")
-        Answer(AddressOf Window.VisitThisOpportuniToolStripMenuItem.PerformClick, "Yes", "OK")
+        Answer(AddressOf Window.RemoveFromFavoritesToolStripMenuItem.PerformClick, "Yes", "OK")
         Assert.Equal({"2"}, Rows("SELECT fav_code FROM favorites"))
         Assert.Equal({"Search Traffic Secrets"}, Listed())
     End Sub
@@ -83,7 +83,7 @@ Public Class JobTests
     Public Sub ClearFavoritesEmptiesTheTable()
         Execute("INSERT INTO favorites (fav_code) VALUES (?), (?)", 2, 6)
         Window.seefav.PerformClick()
-        Answer(AddressOf Window.TyToolStripMenuItem.PerformClick, "Yes")
+        Answer(AddressOf Window.ClearMyFavoritesListToolStripMenuItem.PerformClick, "Yes")
         Assert.Empty(Rows("SELECT fav_code FROM favorites"))
         Assert.Empty(Listed())
     End Sub
@@ -113,9 +113,9 @@ Public Class JobTests
     <Fact>
     Public Sub SelectAllAndDeSelectAllCheckEveryItem()
         Browse("Health", "Fitness")
-        Window.ToolStripMenuItem2.PerformClick()
+        Window.SelectAllToolStripMenuItem.PerformClick()
         Assert.Equal(2, Window.opportunities.CheckedItems.Count)
-        Window.ToolStripMenuItem3.PerformClick()
+        Window.DeSelectAllToolStripMenuItem.PerformClick()
         Assert.Empty(Window.opportunities.CheckedItems)
     End Sub
 

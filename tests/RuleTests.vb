@@ -50,7 +50,7 @@ Public Class RuleTests
         Assert.Equal({"Favorites|1 records added to your favorites."}, Answer(AddressOf Window.AddToFavoritesToolStripMenuItem.PerformClick, "OK"))
         Window.seefav.PerformClick()
         Window.opportunities.SelectedIndex = 0
-        Dim shown = Answer(AddressOf Window.VisitThisOpportuniToolStripMenuItem.PerformClick, "No")
+        Dim shown = Answer(AddressOf Window.RemoveFromFavoritesToolStripMenuItem.PerformClick, "No")
         Assert.Equal({"Remove Confirmation|Are you sure you want to remove this opportunity from your favorites list?"}, shown)
         Assert.Equal({"6"}, Rows("SELECT fav_code FROM favorites"))
         Assert.Equal({"Healthy Eating Plan"}, Listed())
