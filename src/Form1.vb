@@ -10,7 +10,7 @@ Public Class Form1
     ''' Maps each subcategory combo index to its categories.Id. It is refilled only when a category
     ''' returns rows, so an empty result leaves the previous list and ids in place.
     ''' </summary>
-    Private opp() As Integer
+    Private category_ids() As Integer
     ''' <summary>
     ''' prod, details and hop run parallel to the opportunities list: entry i holds the product id,
     ''' description and hoplink of list item i. Each loader refills all three together with the
@@ -81,10 +81,10 @@ Public Class Form1
             If subcategory.Items.Count > 0 Then subcategory.Items.Clear()
             ' ReDim takes an upper bound, so this gives icount + 1 slots and the last one stays
             ' unused.
-            ReDim opp(icount)
+            ReDim category_ids(icount)
             For scount As Integer = 0 To icount - 1
                 subcategory.Items.Add(Oppsub1.categories(scount).sub_category)
-                opp(scount) = Oppsub1.categories(scount).Id
+                category_ids(scount) = Oppsub1.categories(scount).Id
             Next
             subcategory.Text = "[Pick a sub category]"
         End If
@@ -106,20 +106,20 @@ Public Class Form1
 
     Private Sub subcategory_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subcategory.SelectedIndexChanged
 
-        Dim pid As Integer
+        Dim category_id As Integer
 
         ' Clearing the combo for a new category leaves no selection, and nothing to list.
         If subcategory.SelectedIndex < 0 Then Exit Sub
         Cursor.Current = Cursors.WaitCursor
-        ' The index into opp matches the subcategory's position in the combo box, because
+        ' The index into category_ids matches the subcategory's position in the combo box, because
         ' sub_category fills both in the same loop.
-        pid = opp(subcategory.SelectedIndex)
+        category_id = category_ids(subcategory.SelectedIndex)
 
-        products_list(pid)
+        products_list(category_id)
 
     End Sub
 
-    Private Sub products_list(ByVal pid As Integer)
+    Private Sub products_list(ByVal category_id As Integer)
 
         Dim icount As Integer
 
@@ -127,7 +127,7 @@ Public Class Form1
             Product1.Clear()
             OleDbDataAdapter3.SelectCommand.CommandText = "SELECT * FROM products WHERE category_id=?"
             OleDbDataAdapter3.SelectCommand.Parameters.Clear()
-            OleDbDataAdapter3.SelectCommand.Parameters.AddWithValue("category_id", pid)
+            OleDbDataAdapter3.SelectCommand.Parameters.AddWithValue("category_id", category_id)
             OleDbDataAdapter3.Fill(Product1)
         Catch ex As Exception
             MessageBox.Show("An error occured while accessing products file." & vbCr & ex.Message, _
@@ -468,8 +468,8 @@ Public Class Form1
     End Sub
 
     Private Sub create_hop()
-        Dim keyy As String
-        Dim fkey As String
+        Dim nickname As String
+        Dim url As String
         Dim pk As Integer
         Dim counter As Integer = 0
 
@@ -487,21 +487,21 @@ Public Class Form1
 
                 ' InputBox returns an empty string on Cancel, so Cancel and a blank entry both
                 ' skip the insert.
-                keyy = InputBox("Enter your ClickBank nickname:", "ClickBank nickname")
-                If keyy <> "" Then
+                nickname = InputBox("Enter your ClickBank nickname:", "ClickBank nickname")
+                If nickname <> "" Then
 
                     If OleDbConnection1.State = ConnectionState.Closed Then OleDbConnection1.Open()
                     For Each pk In Me.opportunities.CheckedIndices
                         Try
                             ' A failed insert closes the connection, so it is opened again for the next one.
                             If OleDbConnection1.State = ConnectionState.Closed Then OleDbConnection1.Open()
-                            fkey = Mid(hop(pk), hop(pk).IndexOf(".") + 2, hop(pk).Length)
+                            url = Mid(hop(pk), hop(pk).IndexOf(".") + 2, hop(pk).Length)
                             OleDbCommand1.CommandText = "INSERT INTO hoplinks (nickname,url) VALUES(?,?)"
                             OleDbCommand1.Parameters.Clear()
                             ' OLE DB parameters are bound by position, not by name, so these two
                             ' calls must stay in the same order as the ? marks in the INSERT.
-                            OleDbCommand1.Parameters.AddWithValue("nickname", keyy)
-                            OleDbCommand1.Parameters.AddWithValue("url", If(fkey, ""))
+                            OleDbCommand1.Parameters.AddWithValue("nickname", nickname)
+                            OleDbCommand1.Parameters.AddWithValue("url", If(url, ""))
 
                             OleDbCommand1.ExecuteNonQuery()
                             counter += 1
