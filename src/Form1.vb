@@ -19,7 +19,6 @@ Public Class Form1
     Private prod() As Integer
     Private details() As String
     Private hop() As String
-    Private favor() As Integer
 
     Private Sub fill_in_category()
 
@@ -328,7 +327,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub remove_favorites(ByVal fid As Integer)
+    Private Sub remove_favorites()
 
         Dim pk As Integer
         Dim counter As Integer = 0
@@ -401,10 +400,10 @@ Public Class Form1
                                        MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
 
 
-                        ' prod(k) is taken from whatever list is on screen, so it is a favorite
-                        ' only when the favorites list is showing. The list is reloaded right
-                        ' after the delete.
-                        remove_favorites(prod(k))
+                        ' The checked items are taken from whatever list is on screen, so they are
+                        ' favorites only when the favorites list is showing. The list is reloaded
+                        ' right after the delete.
+                        remove_favorites()
                         see_favorites()
                     End If
 
@@ -417,7 +416,7 @@ Public Class Form1
                                       MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
 
 
-                        remove_favorites(prod(k))
+                        remove_favorites()
                         see_favorites()
                     End If
 
